@@ -1,0 +1,5 @@
+Partial Class adminDataSet
+	Partial Class entrerDataTable
+
+	End Class
+End Class
