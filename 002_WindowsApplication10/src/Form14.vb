@@ -20,7 +20,7 @@ Public Class Form14
 
         ' Y is subtracted because screen y grows downward; with the designer size the centre is
         ' (107, 91).
-        g.DrawLine(clockPen, Int32.Parse(plClock.Width / 2), Int32.Parse(plClock.Height / 2), Int32.Parse(plClock.Width / 2) + CInt(myxLength), Int32.Parse(plClock.Height / 2) - CInt(myyLength))
+        g.DrawLine(clockPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxLength), plClock.Height \ 2 - CInt(myyLength))
 
         If FirstDamnedTick = True Then
             ' The minutes are cut down to a multiple of 12 and add 6/12 of a degree each, so the
@@ -32,7 +32,7 @@ Public Class Form14
             myyHourAngel = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI / 180
             myyHourLength = Math.Sin(myyHourAngel) * 70
 
-            g.DrawLine(clockPen, Int32.Parse(plClock.Width / 2), Int32.Parse(plClock.Height / 2), Int32.Parse(plClock.Width / 2) + CInt(myxHourLength), Int32.Parse(plClock.Height / 2) - CInt(myyHourLength))
+            g.DrawLine(clockPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
 
             FirstDamnedTick = False
         End If
@@ -46,7 +46,7 @@ Public Class Form14
             myyMinAngel = ((90 - (6 * myMin)) * Math.PI / 180)
             myyMinLength = Math.Sin(myyMinAngel) * 95
 
-            g.DrawLine(clockPen, Int32.Parse(plClock.Width / 2), Int32.Parse(plClock.Height / 2), Int32.Parse(plClock.Width / 2) + CInt(myxMinLength), Int32.Parse(plClock.Height / 2) - CInt(myyMinLength))
+            g.DrawLine(clockPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), plClock.Height \ 2 - CInt(myyMinLength))
 
             MinTick = False
         End If
@@ -58,15 +58,15 @@ Public Class Form14
             myyHourAngel = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI / 180
             myyHourLength = Math.Sin(myyHourAngel) * 90
 
-            g.DrawLine(clockPen, Int32.Parse(plClock.Width / 2), Int32.Parse(plClock.Height / 2), Int32.Parse(plClock.Width / 2) + CInt(myxHourLength), Int32.Parse(plClock.Height / 2) - CInt(myyHourLength))
+            g.DrawLine(clockPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
 
             HourTick = False
         End If
 
         ' Both the minute and hour hands are redrawn from the stored end points on every paint, so
         ' they stay visible on paints that leave the flags unset.
-        g.DrawLine(secPen, Int32.Parse(plClock.Width / 2), Int32.Parse(plClock.Height / 2), Int32.Parse(plClock.Width / 2) + CInt(myxMinLength), Int32.Parse(plClock.Height / 2) - CInt(myyMinLength))
-        g.DrawLine(secPen, Int32.Parse(plClock.Width / 2), Int32.Parse(plClock.Height / 2), Int32.Parse(plClock.Width / 2) + CInt(myxHourLength), Int32.Parse(plClock.Height / 2) - CInt(myyHourLength))
+        g.DrawLine(secPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), plClock.Height \ 2 - CInt(myyMinLength))
+        g.DrawLine(secPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
     End Sub
 
     Private Sub tmrMin_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrMin.Tick
