@@ -7,11 +7,6 @@ Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 
-    Public Enum OleDbType
-        [Integer] = 3
-        WChar = 130
-    End Enum
-
     Public Class OleDbConnection
         Friend Inner As SqliteConnection
         Private ReadOnly file As String
@@ -46,14 +41,7 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbParameter
-        Public Property ParameterName As String
-        Public Property OleDbType As OleDbType
         Public Property Value As Object
-
-        Public Sub New(name As String, type As OleDbType)
-            ParameterName = name
-            OleDbType = type
-        End Sub
     End Class
 
     Public Class OleDbCommand
