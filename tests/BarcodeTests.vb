@@ -20,7 +20,7 @@ Public Class BarcodeTests
         form.Texbarc.Text = ""
         Assert.IsNull(form.PicBarCode.BackgroundImage)
         For Each button As Button In {form.Buttprintt, form.Buprave, form.Button1}
-            Dim seen = Dialogs.CloseEach(AddressOf button.PerformClick)
+            Dim seen = CloseEach(AddressOf button.PerformClick)
             Assert.AreEqual(1, seen.Count, button.Text)
         Next
         form.Close()

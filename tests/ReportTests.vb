@@ -6,12 +6,6 @@ Public Class ReportTests
         DatabaseTests.DeleteDatabases()
     End Sub
 
-    Friend Shared Sub Execute(ByVal helper As Object, ByVal query As String)
-        helper.Myreq = query
-        helper.Connecting_in_informatique()
-        helper.Disconnecting_in_informatique()
-    End Sub
-
     Friend Shared Sub AddPurchaseLine(ByVal helper As Object, ByVal code As String, ByVal invoice As String, ByVal day As String)
         Execute(helper, "Insert Into factureachat (codep,nomp,nbrecarton,nbrepiece,nbregpiece,prixc,prixp,prixvente,val,datf,numfac,gangne,prixg) values('" + code + "','x','2','12','24','60','5','7','2027-01-01','" + day + "','" + invoice + "','2','120')")
     End Sub

@@ -1,0 +1,17 @@
+' Form4: a plain window, opened from Form1's "جرد المبيعات" button.
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form4
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.Name = "Form4"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.RightToLeftLayout = True
+        Me.Text = "جرد المبيعات"
+        Me.ResumeLayout(False)
+
+    End Sub
+End Class
