@@ -1,5 +1,5 @@
-' The purchases login, shown by Form14's "مشتريات" button: the sales login's window under its
-' own title.
+' The purchases login, shown by Form14's "مشتريات" button: the sales login's window and check
+' under its own title, leading to the purchase invoice screen Form1.
 Public Class LoginForm2
     Inherits LoginForm1
 
@@ -7,6 +7,10 @@ Public Class LoginForm2
         MyBase.New()
         Me.Name = "LoginForm2"
         Me.Text = "تسجيل الدخول - المشتريات"
+    End Sub
+
+    Protected Overrides Sub OpenWindow()
+        Form1.Show()
     End Sub
 
 End Class
