@@ -122,7 +122,7 @@ Public Class Form1Tests
     End Sub
 
     <Test>
-    Public Sub DeletingTheSelectedLineTakesItsStockBack()
+    Public Sub DeletingTheSelectedLinesTakesTheirStockBack()
         Save("A1", "2", "6")
         Save("A1", "3")
         Save("B2", "1")
@@ -132,6 +132,15 @@ Public Class Form1Tests
         Assert.AreEqual({"A1|2|24|48|3", "B2|1|12|24|3"}, StockRows())
         Assert.AreEqual({"6|48", "7|24"}, Totals())
         Assert.AreEqual(1, form.ListView1.Items.Count)
+        Save("C3", "1")
+        For Each line As ListViewItem In form.ListView1.Items
+            line.Selected = True
+        Next
+        CloseEach(AddressOf form.Button10.PerformClick, DialogResult.Yes)
+        Assert.AreEqual({"A1|2|24|48|6"}, Lines())
+        Assert.AreEqual({"A1|2|24|48|3", "B2|0|0|0|3", "C3|0|0|0|3"}, StockRows())
+        Assert.AreEqual({"6|48", "7|0"}, Totals())
+        Assert.AreEqual(0, form.ListView1.Items.Count)
     End Sub
 
     <Test>

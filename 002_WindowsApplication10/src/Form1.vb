@@ -537,7 +537,7 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Deletes the selected invoice line and reverses its effect on stock: its prixg is read, the
+    ''' Deletes each selected invoice line and reverses its effect on stock: its prixg is read, the
     ''' row is deleted, then the code's stock rows are reduced by the listed boxes, pieces and that
     ''' prixg, e.g. 6, 72 and 300 minus 2, 24 and 100 gives 4, 48 and 200. Rows are found by
     ''' d2.Text, so d2 must still hold the date the list was shown for.
@@ -584,9 +584,9 @@ Public Class Form1
                     Dim itm1 As New ListViewItem
                     itm1 = ListView1.SelectedItems(0)
                     ListView1.Items.Remove(itm1)
-                    affichelistview()
 
                 End While
+                affichelistview()
 
             End If
         End If
