@@ -67,6 +67,8 @@ Public Class Form14
         ' they stay visible on paints that leave the flags unset.
         g.DrawLine(secPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), plClock.Height \ 2 - CInt(myyMinLength))
         g.DrawLine(secPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
+        clockPen.Dispose()
+        secPen.Dispose()
     End Sub
 
     Private Sub tmrMin_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrMin.Tick

@@ -12,6 +12,7 @@ Public Class Form_barcode
         pd_PrintDialog.PrinterSettings.Copies = Convert.ToInt16(nud_Count.Value)
         If pd_PrintDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             PrintDoc.PrinterSettings = pd_PrintDialog.PrinterSettings
+            RemoveHandler PrintDoc.PrintPage, AddressOf PrintDocHandler
             AddHandler PrintDoc.PrintPage, AddressOf PrintDocHandler
         End If
     End Sub
@@ -23,8 +24,11 @@ Public Class Form_barcode
         ev.Graphics.DrawImage(PicBarCode.BackgroundImage, Convert.ToSingle(nud_MarginH.Value), Convert.ToSingle(nud_MarginW.Value), Convert.ToSingle(nud_MarginWBrcode.Value), Convert.ToSingle(nud_MarginHBrcode.Value))
     End Sub
     Private Sub Texbarc_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Texbarc.TextChanged
-        ' Runs on every keystroke, so the stored image always matches the current text.
+        ' Runs on every keystroke, so the stored image always matches the current text; the
+        ' image it replaces is disposed.
+        Dim previous As Image = PicBarCode.BackgroundImage
         PicBarCode.BackgroundImage = Code128(Texbarc.Text, "A")
+        If previous IsNot Nothing Then previous.Dispose()
 
     End Sub
     Private Sub Butred_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butred.Click
@@ -33,6 +37,7 @@ Public Class Form_barcode
         ' is neither printed nor saved.
         mf = PicBarCode.CreateGraphics
         mf.DrawString(Textreding.Text, Me.Font, Brushes.Black, 100, 5)
+        mf.Dispose()
 
     End Sub
     Private Sub Buprave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buprave.Click
@@ -40,6 +45,7 @@ Public Class Form_barcode
             MsgBox("ادخل القيمة", MsgBoxStyle.Critical, "تنبيه")
             Exit Sub
         End If
+        RemoveHandler PrintDoc.PrintPage, AddressOf PrintDocHandler
         AddHandler PrintDoc.PrintPage, AddressOf PrintDocHandler
         pd_PrintDialog.PrinterSettings.Copies = Convert.ToInt16(nud_Count.Value)
         PrintPreviewDialog1.Document = PrintDoc
@@ -59,6 +65,7 @@ Public Class Form_barcode
                 ' Copying the dialog's settings here makes the chosen printer and copy count apply
                 ' to PrintDoc.
                 PrintDoc.PrinterSettings = pd_PrintDialog.PrinterSettings
+                RemoveHandler PrintDoc.PrintPage, AddressOf PrintDocHandler
                 AddHandler PrintDoc.PrintPage, AddressOf PrintDocHandler
                 PrintDoc.Print()
             ElseIf dlgResult = Windows.Forms.DialogResult.Cancel Then

@@ -29,7 +29,12 @@ Public Class class3
         cmd = New OleDbCommand(Myreq, mycon)
 
         'Executer la requette
-        rdr = cmd.ExecuteReader()
+        Try
+            rdr = cmd.ExecuteReader()
+        Catch
+            mycon.Close()
+            Throw
+        End Try
     End Sub
 
     Public Sub Disconnecting_in_informatique()
