@@ -5,12 +5,12 @@ Imports Microsoft.Reporting.WinForms
 Public Class Form11
 
     Private Sub Form11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        xx2(1)
+        FillInvoice(1)
         Me.ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
     End Sub
-    Public Shared Sub xx2(ByVal value As Long)
+    Public Shared Sub FillInvoice(ByVal number As Long)
         ' CInt throws an OverflowException for values outside the Integer range.
-        Form11.factureachatTableAdapter.FillBy(Form11.achat2DataSet.factureachat, CInt(value))
+        Form11.factureachatTableAdapter.FillBy(Form11.achat2DataSet.factureachat, CInt(number))
     End Sub
 
 End Class
