@@ -467,8 +467,7 @@ Public Class Form1
     ''' </summary>
     Private Sub t4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t4.TextChanged
         Try
-            Dim wahid As Double = t6.Text / t4.Text
-            t7.Text = wahid
+            t7.Text = t6.Text / t4.Text
         Catch ex As Exception
         End Try
         Try
@@ -490,8 +489,7 @@ Public Class Form1
     ''' </summary>
     Private Sub t6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t6.TextChanged
         Try
-            Dim wahid As Double = t6.Text / t4.Text
-            t7.Text = wahid
+            t7.Text = t6.Text / t4.Text
         Catch ex As Exception
         End Try
 
@@ -581,9 +579,7 @@ Public Class Form1
                     db_informatique.Connecting_in_informatique()
                     db_informatique.Disconnecting_in_informatique()
 
-                    Dim itm1 As New ListViewItem
-                    itm1 = ListView1.SelectedItems(0)
-                    ListView1.Items.Remove(itm1)
+                    ListView1.Items.Remove(ListView1.SelectedItems(0))
 
                 End While
                 affichelistview()
@@ -630,9 +626,7 @@ Public Class Form1
                     db_informatique2.Disconnecting_in_informatique()
                     calculer()
 
-                    Dim itm1 As New ListViewItem
-                    itm1 = ListView1.Items(0)
-                    ListView1.Items.Remove(itm1)
+                    ListView1.Items.Remove(ListView1.Items(0))
                     affichelistview()
                     db_informatique.Myreq = "Delete From listefacture where numf='" + sqlText(t9.Text) + "' and datf='" + sqlText(d2.Text) + "'"
 
@@ -859,8 +853,7 @@ Public Class Form1
     ''' </summary>
     Private Sub t3_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles t3.TextChanged
         Try
-            Dim wahid As Double = t6.Text / t4.Text
-            t7.Text = wahid
+            t7.Text = t6.Text / t4.Text
         Catch ex As Exception
         End Try
         Try

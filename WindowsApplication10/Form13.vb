@@ -5,7 +5,7 @@
 Public Class Form13
     Private db_informatique2 As class2 = New class2
     Private db_informatique3 As class3 = New class3
-    Dim nbr As Integer = New Integer
+    Dim nbr As Integer
     Dim prg, prp As Double
 
    
