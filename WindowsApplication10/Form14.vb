@@ -12,11 +12,11 @@ Public Class Form14
         Dim secPen As New Pen(Brushes.Blue, 4)
 
         'Paint Second Clock'Hand
-        myxAngel = ((90 - (6 * mySec)) * Math.PI / 180)
-        myxLength = Math.Cos(myxAngel) * 100
+        myxAngle = ((90 - (6 * mySec)) * Math.PI / 180)
+        myxLength = Math.Cos(myxAngle) * 100
 
-        myyAngel = ((90 - (6 * mySec)) * Math.PI / 180)
-        myyLength = Math.Sin(myyAngel) * 100
+        myyAngle = ((90 - (6 * mySec)) * Math.PI / 180)
+        myyLength = Math.Sin(myyAngle) * 100
 
         ' Y is subtracted because screen y grows downward; with the designer size the centre is
         ' (107, 91).
@@ -26,11 +26,11 @@ Public Class Form14
             ' The minutes are cut down to a multiple of 12 and add 6/12 of a degree each, so the
             ' hour hand moves 6 degrees every 12 minutes; for 3:30 the angle is 90 - (12 + 90) =
             ' -12 degrees.
-            myxHourAngel = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI / 180
-            myxHourLength = Math.Cos(myxHourAngel) * 70
+            myxHourAngle = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI / 180
+            myxHourLength = Math.Cos(myxHourAngle) * 70
 
-            myyHourAngel = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI / 180
-            myyHourLength = Math.Sin(myyHourAngel) * 70
+            myyHourAngle = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI / 180
+            myyHourLength = Math.Sin(myyHourAngle) * 70
 
             g.DrawLine(clockPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
 
@@ -40,11 +40,11 @@ Public Class Form14
         ' The minute and hour end points stay in the shared fields between paints and are
         ' recomputed only when a flag is set.
         If MinTick = True Then
-            myxMinAngel = ((90 - (6 * myMin)) * Math.PI / 180)
-            myxMinLength = Math.Cos(myxMinAngel) * 95
+            myxMinAngle = ((90 - (6 * myMin)) * Math.PI / 180)
+            myxMinLength = Math.Cos(myxMinAngle) * 95
 
-            myyMinAngel = ((90 - (6 * myMin)) * Math.PI / 180)
-            myyMinLength = Math.Sin(myyMinAngel) * 95
+            myyMinAngle = ((90 - (6 * myMin)) * Math.PI / 180)
+            myyMinLength = Math.Sin(myyMinAngle) * 95
 
             g.DrawLine(clockPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxMinLength), plClock.Height \ 2 - CInt(myyMinLength))
 
@@ -52,11 +52,11 @@ Public Class Form14
         End If
 
         If HourTick = True Then
-            myxHourAngel = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI / 180
-            myxHourLength = Math.Cos(myxHourAngel) * 90
+            myxHourAngle = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI / 180
+            myxHourLength = Math.Cos(myxHourAngle) * 90
 
-            myyHourAngel = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI / 180
-            myyHourLength = Math.Sin(myyHourAngel) * 90
+            myyHourAngle = (90 - ((6 * (myMin - (myMin Mod 12)) / 12) + (30 * myHour))) * Math.PI / 180
+            myyHourLength = Math.Sin(myyHourAngle) * 90
 
             g.DrawLine(clockPen, plClock.Width \ 2, plClock.Height \ 2, plClock.Width \ 2 + CInt(myxHourLength), plClock.Height \ 2 - CInt(myyHourLength))
 

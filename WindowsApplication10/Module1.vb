@@ -5,9 +5,9 @@ Module Module1
     Public myMin As Integer = Now.Minute
     Public myHour As Integer = Now.Hour
 
-    Public myxAngel, myyAngel, myxLength, myyLength As Double
-    Public myxMinAngel, myyMinAngel, myxMinLength, myyMinLength As Double
-    Public myxHourAngel, myyHourAngel, myxHourLength, myyHourLength As Double
+    Public myxAngle, myyAngle, myxLength, myyLength As Double
+    Public myxMinAngle, myyMinAngle, myxMinLength, myyMinLength As Double
+    Public myxHourAngle, myyHourAngle, myxHourLength, myyHourLength As Double
 
     ' The first paint draws the hour hand; the first rollovers of seconds and minutes start
     ' tmrMin and tmrHour.
