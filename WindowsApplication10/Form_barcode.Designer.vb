@@ -27,20 +27,20 @@ Partial Class Form_barcode
         Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog
         Me.PageSetupDialog1 = New System.Windows.Forms.PageSetupDialog
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
-        Me.Buttprintt = New System.Windows.Forms.Button
+        Me.Butprint = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
-        Me.Buprave = New System.Windows.Forms.Button
+        Me.Butpreview = New System.Windows.Forms.Button
         Me.Textreding = New System.Windows.Forms.TextBox
         Me.Butred = New System.Windows.Forms.Button
         Me.butPageSetup = New System.Windows.Forms.Button
-        Me.nud_MarginWBrcode = New System.Windows.Forms.NumericUpDown
-        Me.nud_MarginHBrcode = New System.Windows.Forms.NumericUpDown
+        Me.nud_WidthBarcode = New System.Windows.Forms.NumericUpDown
+        Me.nud_HeightBarcode = New System.Windows.Forms.NumericUpDown
         Me.Label12 = New System.Windows.Forms.Label
         Me.Label13 = New System.Windows.Forms.Label
         Me.nud_Count = New System.Windows.Forms.NumericUpDown
         Me.Label11 = New System.Windows.Forms.Label
-        Me.nud_MarginW = New System.Windows.Forms.NumericUpDown
-        Me.nud_MarginH = New System.Windows.Forms.NumericUpDown
+        Me.nud_MarginTop = New System.Windows.Forms.NumericUpDown
+        Me.nud_MarginLeft = New System.Windows.Forms.NumericUpDown
         Me.Label5 = New System.Windows.Forms.Label
         Me.Label6 = New System.Windows.Forms.Label
         Me.PicBarCode = New System.Windows.Forms.PictureBox
@@ -48,11 +48,11 @@ Partial Class Form_barcode
         Me.Label3 = New System.Windows.Forms.Label
         Me.Button1 = New System.Windows.Forms.Button
         Me.GroupBox1.SuspendLayout()
-        CType(Me.nud_MarginWBrcode, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.nud_MarginHBrcode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nud_WidthBarcode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nud_HeightBarcode, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.nud_Count, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.nud_MarginW, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.nud_MarginH, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nud_MarginTop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nud_MarginLeft, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicBarCode, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -70,20 +70,20 @@ Partial Class Form_barcode
         '
         Me.GroupBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.GroupBox1.Controls.Add(Me.Button1)
-        Me.GroupBox1.Controls.Add(Me.Buttprintt)
+        Me.GroupBox1.Controls.Add(Me.Butprint)
         Me.GroupBox1.Controls.Add(Me.Label1)
-        Me.GroupBox1.Controls.Add(Me.Buprave)
+        Me.GroupBox1.Controls.Add(Me.Butpreview)
         Me.GroupBox1.Controls.Add(Me.Textreding)
         Me.GroupBox1.Controls.Add(Me.Butred)
         Me.GroupBox1.Controls.Add(Me.butPageSetup)
-        Me.GroupBox1.Controls.Add(Me.nud_MarginWBrcode)
-        Me.GroupBox1.Controls.Add(Me.nud_MarginHBrcode)
+        Me.GroupBox1.Controls.Add(Me.nud_WidthBarcode)
+        Me.GroupBox1.Controls.Add(Me.nud_HeightBarcode)
         Me.GroupBox1.Controls.Add(Me.Label12)
         Me.GroupBox1.Controls.Add(Me.Label13)
         Me.GroupBox1.Controls.Add(Me.nud_Count)
         Me.GroupBox1.Controls.Add(Me.Label11)
-        Me.GroupBox1.Controls.Add(Me.nud_MarginW)
-        Me.GroupBox1.Controls.Add(Me.nud_MarginH)
+        Me.GroupBox1.Controls.Add(Me.nud_MarginTop)
+        Me.GroupBox1.Controls.Add(Me.nud_MarginLeft)
         Me.GroupBox1.Controls.Add(Me.Label5)
         Me.GroupBox1.Controls.Add(Me.Label6)
         Me.GroupBox1.Controls.Add(Me.PicBarCode)
@@ -96,16 +96,16 @@ Partial Class Form_barcode
         Me.GroupBox1.TabIndex = 64
         Me.GroupBox1.TabStop = False
         '
-        'Buttprintt
+        'Butprint
         '
-        Me.Buttprintt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Buttprintt.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.Buttprintt.Location = New System.Drawing.Point(48, 137)
-        Me.Buttprintt.Name = "Buttprintt"
-        Me.Buttprintt.Size = New System.Drawing.Size(76, 27)
-        Me.Buttprintt.TabIndex = 108
-        Me.Buttprintt.Text = "طباعة"
-        Me.Buttprintt.UseVisualStyleBackColor = True
+        Me.Butprint.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Butprint.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.Butprint.Location = New System.Drawing.Point(48, 137)
+        Me.Butprint.Name = "Butprint"
+        Me.Butprint.Size = New System.Drawing.Size(76, 27)
+        Me.Butprint.TabIndex = 108
+        Me.Butprint.Text = "طباعة"
+        Me.Butprint.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -118,17 +118,17 @@ Partial Class Form_barcode
         Me.Label1.Text = "اسم المنتج"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'Buprave
+        'Butpreview
         '
-        Me.Buprave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Buprave.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.Buprave.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.Buprave.Location = New System.Drawing.Point(48, 104)
-        Me.Buprave.Name = "Buprave"
-        Me.Buprave.Size = New System.Drawing.Size(78, 27)
-        Me.Buprave.TabIndex = 107
-        Me.Buprave.Text = "معاينة"
-        Me.Buprave.UseVisualStyleBackColor = True
+        Me.Butpreview.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Butpreview.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.Butpreview.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.Butpreview.Location = New System.Drawing.Point(48, 104)
+        Me.Butpreview.Name = "Butpreview"
+        Me.Butpreview.Size = New System.Drawing.Size(78, 27)
+        Me.Butpreview.TabIndex = 107
+        Me.Butpreview.Text = "معاينة"
+        Me.Butpreview.UseVisualStyleBackColor = True
         '
         'Textreding
         '
@@ -162,32 +162,32 @@ Partial Class Form_barcode
         Me.butPageSetup.Text = "الاعدادات"
         Me.butPageSetup.UseVisualStyleBackColor = True
         '
-        'nud_MarginWBrcode
+        'nud_WidthBarcode
         '
-        Me.nud_MarginWBrcode.DecimalPlaces = 2
-        Me.nud_MarginWBrcode.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.nud_MarginWBrcode.Increment = New Decimal(New Integer() {5, 0, 0, 0})
-        Me.nud_MarginWBrcode.Location = New System.Drawing.Point(327, 238)
-        Me.nud_MarginWBrcode.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.nud_MarginWBrcode.Name = "nud_MarginWBrcode"
-        Me.nud_MarginWBrcode.Size = New System.Drawing.Size(69, 22)
-        Me.nud_MarginWBrcode.TabIndex = 101
-        Me.nud_MarginWBrcode.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.nud_MarginWBrcode.Value = New Decimal(New Integer() {185, 0, 0, 0})
+        Me.nud_WidthBarcode.DecimalPlaces = 2
+        Me.nud_WidthBarcode.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.nud_WidthBarcode.Increment = New Decimal(New Integer() {5, 0, 0, 0})
+        Me.nud_WidthBarcode.Location = New System.Drawing.Point(327, 238)
+        Me.nud_WidthBarcode.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.nud_WidthBarcode.Name = "nud_WidthBarcode"
+        Me.nud_WidthBarcode.Size = New System.Drawing.Size(69, 22)
+        Me.nud_WidthBarcode.TabIndex = 101
+        Me.nud_WidthBarcode.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nud_WidthBarcode.Value = New Decimal(New Integer() {185, 0, 0, 0})
         '
-        'nud_MarginHBrcode
+        'nud_HeightBarcode
         '
-        Me.nud_MarginHBrcode.DecimalPlaces = 2
-        Me.nud_MarginHBrcode.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.nud_MarginHBrcode.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.nud_MarginHBrcode.Increment = New Decimal(New Integer() {5, 0, 0, 0})
-        Me.nud_MarginHBrcode.Location = New System.Drawing.Point(327, 210)
-        Me.nud_MarginHBrcode.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.nud_MarginHBrcode.Name = "nud_MarginHBrcode"
-        Me.nud_MarginHBrcode.Size = New System.Drawing.Size(69, 22)
-        Me.nud_MarginHBrcode.TabIndex = 102
-        Me.nud_MarginHBrcode.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.nud_MarginHBrcode.Value = New Decimal(New Integer() {85, 0, 0, 0})
+        Me.nud_HeightBarcode.DecimalPlaces = 2
+        Me.nud_HeightBarcode.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.nud_HeightBarcode.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.nud_HeightBarcode.Increment = New Decimal(New Integer() {5, 0, 0, 0})
+        Me.nud_HeightBarcode.Location = New System.Drawing.Point(327, 210)
+        Me.nud_HeightBarcode.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.nud_HeightBarcode.Name = "nud_HeightBarcode"
+        Me.nud_HeightBarcode.Size = New System.Drawing.Size(69, 22)
+        Me.nud_HeightBarcode.TabIndex = 102
+        Me.nud_HeightBarcode.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nud_HeightBarcode.Value = New Decimal(New Integer() {85, 0, 0, 0})
         '
         'Label12
         '
@@ -239,31 +239,31 @@ Partial Class Form_barcode
         Me.Label11.TabIndex = 94
         Me.Label11.Text = ": العدد"
         '
-        'nud_MarginW
+        'nud_MarginTop
         '
-        Me.nud_MarginW.DecimalPlaces = 2
-        Me.nud_MarginW.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.nud_MarginW.Increment = New Decimal(New Integer() {5, 0, 0, 0})
-        Me.nud_MarginW.Location = New System.Drawing.Point(191, 166)
-        Me.nud_MarginW.Maximum = New Decimal(New Integer() {500, 0, 0, 0})
-        Me.nud_MarginW.Name = "nud_MarginW"
-        Me.nud_MarginW.Size = New System.Drawing.Size(67, 22)
-        Me.nud_MarginW.TabIndex = 90
-        Me.nud_MarginW.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.nud_MarginW.Value = New Decimal(New Integer() {29, 0, 0, 0})
+        Me.nud_MarginTop.DecimalPlaces = 2
+        Me.nud_MarginTop.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.nud_MarginTop.Increment = New Decimal(New Integer() {5, 0, 0, 0})
+        Me.nud_MarginTop.Location = New System.Drawing.Point(191, 166)
+        Me.nud_MarginTop.Maximum = New Decimal(New Integer() {500, 0, 0, 0})
+        Me.nud_MarginTop.Name = "nud_MarginTop"
+        Me.nud_MarginTop.Size = New System.Drawing.Size(67, 22)
+        Me.nud_MarginTop.TabIndex = 90
+        Me.nud_MarginTop.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nud_MarginTop.Value = New Decimal(New Integer() {29, 0, 0, 0})
         '
-        'nud_MarginH
+        'nud_MarginLeft
         '
-        Me.nud_MarginH.DecimalPlaces = 1
-        Me.nud_MarginH.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.nud_MarginH.Increment = New Decimal(New Integer() {5, 0, 0, 0})
-        Me.nud_MarginH.Location = New System.Drawing.Point(345, 167)
-        Me.nud_MarginH.Maximum = New Decimal(New Integer() {500, 0, 0, 0})
-        Me.nud_MarginH.Name = "nud_MarginH"
-        Me.nud_MarginH.Size = New System.Drawing.Size(51, 22)
-        Me.nud_MarginH.TabIndex = 92
-        Me.nud_MarginH.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.nud_MarginH.Value = New Decimal(New Integer() {5, 0, 0, 0})
+        Me.nud_MarginLeft.DecimalPlaces = 1
+        Me.nud_MarginLeft.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.nud_MarginLeft.Increment = New Decimal(New Integer() {5, 0, 0, 0})
+        Me.nud_MarginLeft.Location = New System.Drawing.Point(345, 167)
+        Me.nud_MarginLeft.Maximum = New Decimal(New Integer() {500, 0, 0, 0})
+        Me.nud_MarginLeft.Name = "nud_MarginLeft"
+        Me.nud_MarginLeft.Size = New System.Drawing.Size(51, 22)
+        Me.nud_MarginLeft.TabIndex = 92
+        Me.nud_MarginLeft.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nud_MarginLeft.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'Label5
         '
@@ -349,11 +349,11 @@ Partial Class Form_barcode
         Me.Text = "الباركود"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
-        CType(Me.nud_MarginWBrcode, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.nud_MarginHBrcode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nud_WidthBarcode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nud_HeightBarcode, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.nud_Count, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.nud_MarginW, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.nud_MarginH, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nud_MarginTop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nud_MarginLeft, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicBarCode, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
@@ -364,20 +364,20 @@ Partial Class Form_barcode
     Friend WithEvents Textreding As System.Windows.Forms.TextBox
     Friend WithEvents Butred As System.Windows.Forms.Button
     Friend WithEvents butPageSetup As System.Windows.Forms.Button
-    Friend WithEvents nud_MarginWBrcode As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nud_MarginHBrcode As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_WidthBarcode As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_HeightBarcode As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents nud_Count As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents nud_MarginW As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nud_MarginH As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_MarginTop As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_MarginLeft As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents PicBarCode As System.Windows.Forms.PictureBox
     Friend WithEvents Texbarc As System.Windows.Forms.TextBox
-    Friend WithEvents Buttprintt As System.Windows.Forms.Button
-    Friend WithEvents Buprave As System.Windows.Forms.Button
+    Friend WithEvents Butprint As System.Windows.Forms.Button
+    Friend WithEvents Butpreview As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button

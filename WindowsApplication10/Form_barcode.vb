@@ -18,10 +18,10 @@ Public Class Form_barcode
     End Sub
 
     Private Sub PrintDocHandler(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
-        ' X comes from nud_MarginH and Y from nud_MarginW, and the image is scaled to
-        ' nud_MarginWBrcode by nud_MarginHBrcode; with the defaults it is drawn at (5, 29), 185
+        ' X comes from nud_MarginLeft and Y from nud_MarginTop, and the image is scaled to
+        ' nud_WidthBarcode by nud_HeightBarcode; with the defaults it is drawn at (5, 29), 185
         ' wide and 85 high, in page units.
-        ev.Graphics.DrawImage(PicBarCode.BackgroundImage, Convert.ToSingle(nud_MarginH.Value), Convert.ToSingle(nud_MarginW.Value), Convert.ToSingle(nud_MarginWBrcode.Value), Convert.ToSingle(nud_MarginHBrcode.Value))
+        ev.Graphics.DrawImage(PicBarCode.BackgroundImage, Convert.ToSingle(nud_MarginLeft.Value), Convert.ToSingle(nud_MarginTop.Value), Convert.ToSingle(nud_WidthBarcode.Value), Convert.ToSingle(nud_HeightBarcode.Value))
     End Sub
     Private Sub Texbarc_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Texbarc.TextChanged
         ' Runs on every keystroke, so the stored image always matches the current text; the
@@ -40,7 +40,7 @@ Public Class Form_barcode
         mf.Dispose()
 
     End Sub
-    Private Sub Buprave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buprave.Click
+    Private Sub Butpreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butpreview.Click
         If Texbarc.Text = "" Then
             MsgBox("ادخل القيمة", MsgBoxStyle.Critical, "تنبيه")
             Exit Sub
@@ -51,7 +51,7 @@ Public Class Form_barcode
         PrintPreviewDialog1.Document = PrintDoc
         PrintPreviewDialog1.ShowDialog()
     End Sub
-    Private Sub Buttprintt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttprintt.Click
+    Private Sub Butprint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butprint.Click
         Try
             If Texbarc.Text = "" Then
                 MsgBox("ادخل القيمة", MsgBoxStyle.Critical, "تنبيه")

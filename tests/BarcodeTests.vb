@@ -19,7 +19,7 @@ Public Class BarcodeTests
         form.Texbarc.Text = "A"
         form.Texbarc.Text = ""
         Assert.IsNull(form.PicBarCode.BackgroundImage)
-        For Each button As Button In {form.Buttprintt, form.Buprave, form.Button1}
+        For Each button As Button In {form.Butprint, form.Butpreview, form.Button1}
             Dim seen = CloseEach(AddressOf button.PerformClick)
             Assert.AreEqual(1, seen.Count, button.Text)
         Next
